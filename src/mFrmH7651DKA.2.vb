@@ -24,7 +24,7 @@ Partial Public Class mFrmH7651DKA
     ''' gets indices 0 to 3. If this line were placed above mintMax項目, the bound would be 0 and each
     ''' array would hold one element. Changing mintMax項目 later does not resize these arrays.
     ''' </summary>
-    Private cntTextBox(mintMax項目) As WelvolorTextBox.WelvolorTextBox
+    Private cntTextBox(mintMax項目) As NnsTextBox.NnsTextBox
     Private cntLabel(mintMax項目) As Label
 
     '最後に入力してあったコントロール
@@ -49,37 +49,37 @@ Partial Public Class mFrmH7651DKA
         InitializeComponent()
     End Sub
 
-    Public WithEvents txt担当者 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtYYYYMM As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtNAI_DAY As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtAT As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA130 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA120 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA110 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA100 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA90 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA80 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA70 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA60 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA50 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA40 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA30 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtA20 As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtWARI_CNT As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtABS_TIME_S As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtK_OVE_TIME As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtLAT_TIME As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtABS_TIME As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtG2_CNT As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtG1_CNT As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtKOJYO_TIME As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtH_OVE_TIME As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtWARI_DAY As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtJ_OVE_TIME_S As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtH_OVE_TIME_S As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtSOUSAI_TIME As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtTYUKYU_DAY As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtYUKYU_DAY As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtG_N_TIME As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txtG_B_TIME As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents txt担当者 As NnsTextBox.NnsTextBox
+    Public WithEvents txtYYYYMM As NnsTextBox.NnsTextBox
+    Public WithEvents txtNAI_DAY As NnsTextBox.NnsTextBox
+    Public WithEvents txtAT As NnsTextBox.NnsTextBox
+    Public WithEvents txtA130 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA120 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA110 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA100 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA90 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA80 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA70 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA60 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA50 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA40 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA30 As NnsTextBox.NnsTextBox
+    Public WithEvents txtA20 As NnsTextBox.NnsTextBox
+    Public WithEvents txtWARI_CNT As NnsTextBox.NnsTextBox
+    Public WithEvents txtABS_TIME_S As NnsTextBox.NnsTextBox
+    Public WithEvents txtK_OVE_TIME As NnsTextBox.NnsTextBox
+    Public WithEvents txtLAT_TIME As NnsTextBox.NnsTextBox
+    Public WithEvents txtABS_TIME As NnsTextBox.NnsTextBox
+    Public WithEvents txtG2_CNT As NnsTextBox.NnsTextBox
+    Public WithEvents txtG1_CNT As NnsTextBox.NnsTextBox
+    Public WithEvents txtKOJYO_TIME As NnsTextBox.NnsTextBox
+    Public WithEvents txtH_OVE_TIME As NnsTextBox.NnsTextBox
+    Public WithEvents txtWARI_DAY As NnsTextBox.NnsTextBox
+    Public WithEvents txtJ_OVE_TIME_S As NnsTextBox.NnsTextBox
+    Public WithEvents txtH_OVE_TIME_S As NnsTextBox.NnsTextBox
+    Public WithEvents txtSOUSAI_TIME As NnsTextBox.NnsTextBox
+    Public WithEvents txtTYUKYU_DAY As NnsTextBox.NnsTextBox
+    Public WithEvents txtYUKYU_DAY As NnsTextBox.NnsTextBox
+    Public WithEvents txtG_N_TIME As NnsTextBox.NnsTextBox
+    Public WithEvents txtG_B_TIME As NnsTextBox.NnsTextBox
 End Class

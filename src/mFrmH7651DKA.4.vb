@@ -28,12 +28,12 @@ Partial Public Class mFrmH7651DKA
 
         If gobjCommDB.pfc共通開始(Nothing) = False Then
             MessageBox.Show("プログラム開始できませんでした。強制終了します。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
+            End
         End If
 
         If gobjCommDB.pfcDBOpen() = False Then
             MessageBox.Show("データベースに接続できませんでした。強制終了します。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
+            End
         End If
         '/* データベース接続 */
         gobjSYSTM.mcnnMate = gobjCommDB.mcnnMate
@@ -674,7 +674,7 @@ NEXT_lngROW定位置:
 
 
 
-    Private Sub CntFP_cntFkey_Mouse(e As Boolean, intButtonPos As Integer)
+    Private Sub CntFP_cntFkey_Mouse(e As Boolean, intButtonPos As Integer) Handles CntFP.cntFkey_Mouse
 
         If e = True Then
             Select Case intButtonPos

@@ -37,22 +37,22 @@ Partial Public Class mFrmH7651DKA
         ' With a single row both F9 and F10 are off. At the first row F9 is off, and at the last
         ' row F10 is off.
         If lngTop = lngEnd Then
-            mcntFPintF_FUNC(9) = False
-            mcntFPintF_FUNC(10) = False
+            CntFP.mcntFPintF_FUNC(9) = False
+            CntFP.mcntFPintF_FUNC(10) = False
 
         ElseIf lngTop >= intTarget Then
-            mcntFPintF_FUNC(9) = False
-            mcntFPintF_FUNC(10) = True
+            CntFP.mcntFPintF_FUNC(9) = False
+            CntFP.mcntFPintF_FUNC(10) = True
 
         ElseIf lngEnd <= intTarget Then
-            mcntFPintF_FUNC(9) = True
-            mcntFPintF_FUNC(10) = False
+            CntFP.mcntFPintF_FUNC(9) = True
+            CntFP.mcntFPintF_FUNC(10) = False
 
         Else
-            mcntFPintF_FUNC(9) = True
-            mcntFPintF_FUNC(10) = True
+            CntFP.mcntFPintF_FUNC(9) = True
+            CntFP.mcntFPintF_FUNC(10) = True
         End If
-        cntsubFP_Disp(1)
+        CntFP.cntsubFP_Disp(1)
     End Sub
 
     Private Sub subTantoUoDown_Get(intUpDown As Integer)
@@ -98,8 +98,8 @@ Partial Public Class mFrmH7651DKA
         '担当者のチェック
         lngCD = Val(txt担当者.Text)
 
-        mcntFPstrMsg = ""               'ガイダンス表示
-        cntsubFP_Disp(5)
+        CntFP.mcntFPstrMsg = ""               'ガイダンス表示
+        CntFP.cntsubFP_Disp(5)
 
         ' The cancel flag skips the lookup once and is then reset. It is also reset at the end, so
         ' it never lasts beyond one LostFocus.
@@ -117,9 +117,9 @@ Partial Public Class mFrmH7651DKA
             txtYYYYMM.Enabled = False
 
             ' F9 and F10 stay off while a month's records are shown.
-            mcntFPintF_FUNC(9) = False
-            mcntFPintF_FUNC(10) = False
-            cntsubFP_Disp(1)
+            CntFP.mcntFPintF_FUNC(9) = False
+            CntFP.mcntFPintF_FUNC(10) = False
+            CntFP.cntsubFP_Disp(1)
 
             'DB読込
             '空のSIFTTRのデータテーブルを作成する
@@ -137,14 +137,14 @@ Partial Public Class mFrmH7651DKA
             '-------------------------------------------------------------------------------
 
             'ファンクションボタンの設定
-            mcntFPintF_FUNC(1) = False
-            mcntFPintF_FUNC(3) = True
-            mcntFPintF_FUNC(5) = True
-            mcntFPintF_FUNC(12) = True
-            mcntFPintF_FUNC(13) = False
-            mcntFPintF_FUNC(17) = False
+            CntFP.mcntFPintF_FUNC(1) = False
+            CntFP.mcntFPintF_FUNC(3) = True
+            CntFP.mcntFPintF_FUNC(5) = True
+            CntFP.mcntFPintF_FUNC(12) = True
+            CntFP.mcntFPintF_FUNC(13) = False
+            CntFP.mcntFPintF_FUNC(17) = False
             Panel2.Visible = True
-            cntsubFP_Disp(1)
+            CntFP.cntsubFP_Disp(1)
         End If
 
         gblnTanto_Cancel = False
