@@ -16,6 +16,7 @@ Public NotInheritable Class Screen
 
     Public Shared ReadOnly Folder As String = Application.StartupPath
     Public Shared ReadOnly DbFile As String = IO.Path.Combine(Folder, "test.db")
+    Public Shared ReadOnly LogFolder As String = IO.Path.Combine(Folder, "LOG")
     ' The month that the screen opens with, as yyyyMM.
     Public Shared ReadOnly LastMonth As Integer = CInt(Format(Now.AddMonths(-1), "yyyyMM"))
 
@@ -53,10 +54,11 @@ Public NotInheritable Class Screen
             .Xml担当者 = "00001"
             .Xml実行チェック = False
             .XmlLOG = "1"
-            .XmlLOG_PATH = IO.Path.Combine(Folder, "LOG")
+            .XmlLOG_PATH = LogFolder
         End With
         If setSettings IsNot Nothing Then setSettings(objComm.Xml初期設定)
         objComm.psb共通終了()
+        If IO.Directory.Exists(LogFolder) Then IO.Directory.Delete(LogFolder, True)
 
         ' What a new process holds: FormClosed clears these and Load adds the tables' columns.
         gobjCommDB = New clsCommDB
@@ -178,6 +180,17 @@ Public NotInheritable Class Screen
         Enter(Form.txt担当者, CStr(lngTanto))
     End Sub
 
+    ''' <summary>The settings file as the program reads it.</summary>
+    Public Shared Function Settings() As cls初期設定
+        Dim objComm As New clsCommDB With {.mstrPATH = Folder}
+        Assert.True(objComm.pfc共通開始(Nothing))
+        Return objComm.Xml初期設定
+    End Function
+
+    Public Shared Function LogLines() As String()
+        Return IO.Directory.GetFiles(LogFolder).SelectMany(Function(f) IO.File.ReadAllLines(f)).ToArray()
+    End Function
+
     '/* The database */
     Public Shared Sub Execute(strSQL As String)
         Using cnn As New SqliteConnection("Data Source=" & DbFile)
@@ -198,6 +211,8 @@ Public NotInheritable Class Screen
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Form IsNot Nothing AndAlso Not Form.IsDisposed Then
+            ' As F1 does, so that the staff field's LostFocus skips its lookup while closing.
+            gblnTanto_Cancel = True
             Form.Close()
             Pump(100)
         End If
