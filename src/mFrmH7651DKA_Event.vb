@@ -397,7 +397,7 @@ Partial Public Class mFrmH7651DKA
         Else
             ' The month in txtYYYYMM decides the rounding, so the same hours entered under a
             ' different month can give a different result.
-            decFigure = Int(decData Mod 1 * 10)
+            decFigure = Int((decData Mod 1) * 10)
 
             Select Case decFigure
                 Case 0, 1, 2, 3, 4

@@ -11,6 +11,9 @@ Public Class MonthTests
         End Using
 
         Using scr As Screen = New Screen().Show()
+            scr.Enter(scr.Form.txtYYYYMM, "202413")
+            Assert.Equal({"入力は 年月 です。"}, scr.Seen)
+            Assert.Same(scr.Form.txtYYYYMM, scr.Form.ActiveControl)
             scr.Enter(scr.Form.txtYYYYMM, "2024/02")
             Assert.Equal("2024/02 月度のデーターはありません。", scr.Keys.mcntFPstrMsg)
             Assert.False(scr.Keys.mcntFPintF_FUNC(9))

@@ -21,7 +21,8 @@ Public NotInheritable Class Screen
     Public Shared ReadOnly LastMonth As Integer = CInt(Format(Now.AddMonths(-1), "yyyyMM"))
 
     ' Company 1 closes at month end. Staff 1 (store 2) and 2 (store 1, password 1234) have a live
-    ' monthly record for last month, staff 3 none. Staff 1 has planned days 1 to 3.
+    ' monthly record for last month, staff 3 none. Staff 1 has planned days 1 to 3 of shift A
+    ' (9:00-18:00, 8 hours); on day 1 worked as planned, on day 2 from 8:30 to 19:00.
     Public Shared ReadOnly BaseRows As String =
         "INSERT INTO SYSTM (KAISYA, HAJIME, SIME) VALUES (1, 4, 0);" &
         "INSERT INTO TANTO (KAISYA, CD, NAME, PASSWORD, TLEVEL, TENPO, SALARY) VALUES " &
@@ -32,7 +33,9 @@ Public NotInheritable Class Screen
         "(1, {0}, 1, 0, 3), (1, {0}, 2, 1, 0);" &
         "INSERT INTO SIFTTR (KAISYA, S_DATE, TANTO, CD_TEXT, SFLAG_J, SK_TIME, TK_TIME, BK1_ST, BK1_ED) VALUES " &
         "(1, {0}01, 1, 'A', 1, 900, 1800, 1200, 1300), (1, {0}02, 1, 'A', 1, 900, 1800, 1200, 1300), " &
-        "(1, {0}03, 1, 'A', 1, 900, 1800, 1200, 1300);"
+        "(1, {0}03, 1, 'A', 1, 900, 1800, 1200, 1300);" &
+        "UPDATE SIFTTR SET CD_TEXT_J = 'A', SK_TIME_J = 900, TK_TIME_J = 1800, BK1_ST_J = 1200, BK1_ED_J = 1300 WHERE S_DATE = {0}01;" &
+        "UPDATE SIFTTR SET CD_TEXT_J = 'A', SK_TIME_J = 830, TK_TIME_J = 1900, BK1_ST_J = 1200, BK1_ED_J = 1300 WHERE S_DATE = {0}02;"
 
     Public Form As mFrmH7651DKA
     Public ReadOnly Seen As New List(Of String)
@@ -140,6 +143,11 @@ Public NotInheritable Class Screen
         Return CType(Form.Controls.Find(strName, True)(0), T)
     End Function
 
+    ''' <summary>The text of a control of the form, by name.</summary>
+    Public Function Text(strName As String) As String
+        Return Find(Of Control)(strName).Text
+    End Function
+
     Public ReadOnly Property Keys As cntFkeyPanel1250.cntFkeyPanel1250
         Get
             Return Find(Of cntFkeyPanel1250.cntFkeyPanel1250)("CntFP")
@@ -190,6 +198,14 @@ Public NotInheritable Class Screen
     Public Shared Function LogLines() As String()
         Return IO.Directory.GetFiles(LogFolder).SelectMany(Function(f) IO.File.ReadAllLines(f)).ToArray()
     End Function
+
+    ''' <summary>Puts a value into a grid cell and leaves it for the next cell, as typing and Enter do.</summary>
+    Public Sub EditCell(intRow As Integer, strCell As String, objValue As Object)
+        Grid.CurrentCellPosition = New GrapeCity.Win.MultiRow.CellPosition(intRow, strCell)
+        Grid(intRow, strCell).Value = objValue
+        Grid.CurrentCellPosition = New GrapeCity.Win.MultiRow.CellPosition(intRow, Grid.Columns(Grid.Columns(strCell).Index + 1).Name)
+        Pump()
+    End Sub
 
     '/* The database */
     Public Shared Sub Execute(strSQL As String)

@@ -1,0 +1,35 @@
+Public Class DeleteTests
+
+    <Fact>
+    Public Sub Delete_MarksTheDaysAndTheMonthDeletedAndResets()
+        Using scr As Screen = New Screen().Show()
+            scr.Open(1)
+            scr.Press(5)
+            Assert.False(scr.Grid.Visible)
+            Dim intToday As Integer = CInt(Format(Now, "yyyyMMdd"))
+            Assert.All(Screen.Query("SELECT DELDATE FROM SIFTTR WHERE TANTO = 1").Rows.Cast(Of DataRow),
+                       Sub(row) Assert.Equal(CLng(intToday), row("DELDATE")))
+            Assert.Equal(CLng(intToday), Screen.Query("SELECT DELDATE FROM SIFTMR WHERE TANTO = 1").Rows(0)("DELDATE"))
+            Assert.Equal(0L, Screen.Query("SELECT DELDATE FROM SIFTMR WHERE TANTO = 2").Rows(0)("DELDATE"))
+            Assert.Contains(Screen.LogLines(), Function(strLine) strLine.EndsWith("勤怠データーを削除しました。 担当者:1"))
+
+            ' Registered again, the deleted days are erased and written anew.
+            scr.Open(1)
+            scr.Press(12)
+            Assert.Equal(0, Screen.Query("SELECT * FROM SIFTTR WHERE TANTO = 1 AND DELDATE <> 0").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Delete_FailureSaysSo()
+        Using scr As Screen = New Screen(setSettings:=Sub(xml) xml.Xml実行チェック = True).Show()
+            scr.Open(1)
+            Screen.Execute("DROP TABLE SIFTTR")
+            scr.Answers.Enqueue(Screen.Answer(DialogResult.Yes))
+            scr.Press(5)
+            Assert.Equal({"削除します。" & vbCrLf & "  処理を続行していいいですか？" & vbCrLf & vbCrLf & "  はい=続行　いいえ=終了 ", "削除できませんでした"}, scr.Seen)
+            Assert.Equal(0L, Screen.Query("SELECT DELDATE FROM SIFTMR WHERE TANTO = 1").Rows(0)("DELDATE"))
+        End Using
+    End Sub
+
+End Class
