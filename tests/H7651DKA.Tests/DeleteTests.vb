@@ -17,6 +17,13 @@ Public Class DeleteTests
             scr.Open(1)
             scr.Press(12)
             Assert.Equal(0, Screen.Query("SELECT * FROM SIFTTR WHERE TANTO = 1 AND DELDATE <> 0").Rows.Count)
+            scr.Open(1)
+            scr.Press(5)
+        End Using
+
+        ' Read again, the month no longer lists staff 1.
+        Using scr As Screen = New Screen(blnKeepDatabase:=True).Show()
+            Assert.Equal({2L}, gdtbTanto.Rows.Cast(Of DataRow).Select(Function(row) CLng(row("CD"))))
         End Using
     End Sub
 

@@ -37,6 +37,16 @@ Public Class ExitAndSettingsTests
             ' Cancel changes nothing.
             scr.Press(17)
             Assert.True(gblnIni実行chk)
+
+            ' F12 now asks first, and No writes nothing.
+            scr.Open(1)
+            scr.EditCell(0, "SK_TIME_J", "830")
+            scr.Answers.Enqueue(Screen.Answer(DialogResult.No))
+            scr.Press(12)
+            Assert.StartsWith("登録します。", scr.Seen.Last())
+            Assert.True(scr.Grid.Visible)
+            Assert.Equal(900L, Screen.Query("SELECT SK_TIME_J FROM SIFTTR WHERE TANTO = 1 ORDER BY S_DATE").Rows(0)(0))
+            scr.Press(3)
             scr.Press(1)
         End Using
 

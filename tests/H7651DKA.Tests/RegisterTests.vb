@@ -38,22 +38,16 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub Register_AsksWhenCheckIsOn_AndRefusesACellInError()
-        Using scr As Screen = New Screen(setSettings:=Sub(xml) xml.Xml実行チェック = True).Show()
+    Public Sub Register_RefusesACellInError()
+        Using scr As Screen = New Screen().Show()
             scr.Open(1)
-            scr.EditCell(0, "SK_TIME_J", "830")
-            scr.Answers.Enqueue(Screen.Answer(DialogResult.No))
-            scr.Press(12)
-            Assert.StartsWith("登録します。", scr.Seen.Single())
-            Assert.True(scr.Grid.Visible)
-            Assert.Equal(3, Screen.Query(DaysOfStaff1).Rows.Count)
-
             ' A bad time typed and F12 at once: the cell is checked as the focus leaves the grid.
             scr.Grid.Focus()
             scr.Grid.CurrentCellPosition = New GrapeCity.Win.MultiRow.CellPosition(1, "SK_TIME_J")
             scr.Grid(1, "SK_TIME_J").Value = "1275"
             scr.Press(12)
-            Assert.Equal("エラーの項目があります", scr.Seen.Last())
+            Assert.Equal({"エラーの項目があります"}, scr.Seen)
+            Assert.True(scr.Grid.Visible)
             Assert.Equal(3, Screen.Query(DaysOfStaff1).Rows.Count)
         End Using
     End Sub

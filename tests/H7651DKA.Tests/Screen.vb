@@ -45,9 +45,13 @@ Public NotInheritable Class Screen
 
     ''' <param name="strRows">Rows instead of BaseRows ({0} is last month).</param>
     ''' <param name="setSettings">Changes to the shipped settings before the start.</param>
-    Public Sub New(Optional strRows As String = Nothing, Optional setSettings As Action(Of cls初期設定) = Nothing)
-        If IO.File.Exists(DbFile) Then IO.File.Delete(DbFile)
-        Execute(IO.File.ReadAllText(IO.Path.Combine(Folder, "schema.sql")) & String.Format(If(strRows, BaseRows), LastMonth))
+    ''' <param name="blnKeepDatabase">Starts again on the database as the last screen left it.</param>
+    Public Sub New(Optional strRows As String = Nothing, Optional setSettings As Action(Of cls初期設定) = Nothing,
+                   Optional blnKeepDatabase As Boolean = False)
+        If Not blnKeepDatabase Then
+            If IO.File.Exists(DbFile) Then IO.File.Delete(DbFile)
+            Execute(IO.File.ReadAllText(IO.Path.Combine(Folder, "schema.sql")) & String.Format(If(strRows, BaseRows), LastMonth))
+        End If
 
         ' The shipped settings, pointed at the test database, through the program's own class.
         Dim objComm As New clsCommDB With {.mstrPATH = Folder}
