@@ -69,26 +69,21 @@ Public Class FrmMs_Get
 
     Private Sub subList_Set()
         Dim strSQL As String = "SELECT CD, NAME FROM TANTO WHERE KAISYA = :KAISYA"
-        Dim cmdSQL As OracleCommand
+        Dim lstParam As New List(Of Object) From {"KAISYA", mintInKaisya}
         Dim dtbList As New DataTable
 
         mblnOutFlag = False
         lvwList.Items.Clear()
 
-        If mblnInCond1_Flag Then strSQL &= " AND " & mstrInCond1_Name & " BETWEEN :FROM1 AND :TO1"
-        If mblnInCond2_Flag Then strSQL &= " AND " & mstrInCond2_Name & " BETWEEN :FROM2 AND :TO2"
-        cmdSQL = New OracleCommand(strSQL & " ORDER BY CD", mcnnMate)
-        cmdSQL.BindByName = True
-        cmdSQL.Parameters.Add("KAISYA", mintInKaisya)
         If mblnInCond1_Flag Then
-            cmdSQL.Parameters.Add("FROM1", mlngInCond1_From)
-            cmdSQL.Parameters.Add("TO1", mlngInCond1_To)
+            strSQL &= " AND " & mstrInCond1_Name & " BETWEEN :FROM1 AND :TO1"
+            lstParam.AddRange({"FROM1", mlngInCond1_From, "TO1", mlngInCond1_To})
         End If
         If mblnInCond2_Flag Then
-            cmdSQL.Parameters.Add("FROM2", mlngInCond2_From)
-            cmdSQL.Parameters.Add("TO2", mlngInCond2_To)
+            strSQL &= " AND " & mstrInCond2_Name & " BETWEEN :FROM2 AND :TO2"
+            lstParam.AddRange({"FROM2", mlngInCond2_From, "TO2", mlngInCond2_To})
         End If
-        Call New OracleDataAdapter(cmdSQL).Fill(dtbList)
+        clsCommDB.psbSQL_Fill(mcnnMate, strSQL & " ORDER BY CD", dtbList, lstParam.ToArray())
 
         For Each drwList As DataRow In dtbList.Rows
             lvwList.Items.Add(CStr(drwList("CD"))).SubItems.Add(CStr(drwList("NAME")))

@@ -83,6 +83,28 @@ Public Class clsCommDB
     End Sub
 
     '/*-------------------------------------------------------------------------------
+    '/*　機能説明 :   SQL を実行して dtbTable に読む
+    '/*　備考 　 :   値は :名前 のパラメータで渡す (objParam は 名前, 値, 名前, 値 ...)
+    '/*-------------------------------------------------------------------------------
+    Public Shared Sub psbSQL_Fill(ByVal cnnMate As OracleConnection, ByVal strSQL As String, ByVal dtbTable As DataTable,
+                                  ByVal ParamArray objParam() As Object)
+        Dim cmd As New OracleCommand(strSQL, cnnMate)
+        Dim intIdx As Integer
+
+        cmd.BindByName = True
+        For intIdx = 0 To objParam.Length - 2 Step 2
+            cmd.Parameters.Add(CStr(objParam(intIdx)), objParam(intIdx + 1))
+        Next
+        Call New OracleDataAdapter(cmd).Fill(dtbTable)
+    End Sub
+
+    '/* 空の文字列は ' ' で書く (Oracle では '' が NULL になり NOT NULL 列に入らない) */
+    Public Shared Function pfcText(ByVal strText As String) As String
+        If strText Is Nothing OrElse strText = "" Then Return " "
+        Return strText
+    End Function
+
+    '/*-------------------------------------------------------------------------------
     '/*　機能説明 :   共通終了 (初期設定 XML を書き戻す)
     '/*-------------------------------------------------------------------------------
     Public Sub psb共通終了()

@@ -12,12 +12,8 @@ Public Class clsSIFTMF
     '/* 会社 mintKaisya のシフトを dtbTable に (時刻は hhmm, STD_TIME は 1/100 時間) */
     Public Function fncSQL_DataTable_Index_Get(ByVal dtbTable As DataTable) As Boolean
         Try
-            Dim cmd As New OracleCommand("SELECT CD_TEXT, SK_TIME, TK_TIME, BK1_ST, BK1_ED, BK2_ST, BK2_ED, STD_TIME" &
-                                         " FROM SIFTMF WHERE KAISYA = :KAISYA ORDER BY CD_TEXT", mcnnMate)
-            cmd.BindByName = True
-            cmd.Parameters.Add("KAISYA", mintKaisya)
-            Dim da As New OracleDataAdapter(cmd)
-            da.Fill(dtbTable)
+            clsCommDB.psbSQL_Fill(mcnnMate, "SELECT CD_TEXT, SK_TIME, TK_TIME, BK1_ST, BK1_ED, BK2_ST, BK2_ED, STD_TIME" &
+                                  " FROM SIFTMF WHERE KAISYA = :KAISYA ORDER BY CD_TEXT", dtbTable, "KAISYA", mintKaisya)
             Return True
         Catch ex As Exception
             Return False

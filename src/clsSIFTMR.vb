@@ -73,13 +73,8 @@ Public Class clsSIFTMR
     Public Function FncSIFTMR_Read_Syori() As Boolean
         Try
             Dim dtb As New DataTable
-            Dim cmd As New OracleCommand("SELECT * FROM SIFTMR WHERE KAISYA = :KAISYA AND SYYMM = :SYYMM AND TANTO = :TANTO", mcnnMate)
-            cmd.BindByName = True
-            cmd.Parameters.Add("KAISYA", mintKaisya)
-            cmd.Parameters.Add("SYYMM", mintSYYMM)
-            cmd.Parameters.Add("TANTO", mlngTANTO)
-            Dim da As New OracleDataAdapter(cmd)
-            da.Fill(dtb)
+            clsCommDB.psbSQL_Fill(mcnnMate, "SELECT * FROM SIFTMR WHERE KAISYA = :KAISYA AND SYYMM = :SYYMM AND TANTO = :TANTO", dtb,
+                                  "KAISYA", mintKaisya, "SYYMM", mintSYYMM, "TANTO", mlngTANTO)
             If dtb.Rows.Count = 0 Then Return True
 
             Dim drow As DataRow = dtb.Rows(0)
@@ -156,7 +151,7 @@ Public Class clsSIFTMR
                                          " WHERE KAISYA = :KAISYA AND SYYMM = :SYYMM AND TANTO = :TANTO", mcnnMate)
             cmd.Parameters.Add("DELDATE", mobjcommDB.mintSYSDATE)
             cmd.Parameters.Add("TNMTNO", mintTNMTNO)
-            cmd.Parameters.Add("PGMID", fncText(mstrPGMID))
+            cmd.Parameters.Add("PGMID", clsCommDB.pfcText(mstrPGMID))
             Return fncExec(cmd, False)
         Catch ex As Exception
             Return False
@@ -207,19 +202,13 @@ Public Class clsSIFTMR
                     cmd.Parameters.Add("G_N_TIME", .mdecG_N_TIME)
                 End With
                 cmd.Parameters.Add("TNMTNO", mintTNMTNO)
-                cmd.Parameters.Add("PGMID", fncText(mstrPGMID))
+                cmd.Parameters.Add("PGMID", clsCommDB.pfcText(mstrPGMID))
             End If
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
             Return False
         End Try
-    End Function
-
-    '/* 空の文字列は ' ' で書く (Oracle では '' が NULL になり NOT NULL 列に入らない) */
-    Private Function fncText(ByVal strText As String) As String
-        If strText Is Nothing OrElse strText = "" Then Return " "
-        Return strText
     End Function
 
 End Class

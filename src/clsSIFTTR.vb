@@ -52,16 +52,10 @@ Public Class clsSIFTTR
     '/* 担当者 lngInTanto_F の intInS_Date_F ～ intInS_Date_T の行 (削除済みも) を dtbTable に */
     Public Function FncSQL_DataTable_Data_Get_H7651DK(ByVal dtbTable As DataTable) As Boolean
         Try
-            Dim cmd As New OracleCommand("SELECT * FROM SIFTTR" &
-                                         " WHERE KAISYA = :KAISYA AND TANTO = :TANTO AND S_DATE BETWEEN :S_DATE_F AND :S_DATE_T" &
-                                         " ORDER BY S_DATE", mcnnMate)
-            cmd.BindByName = True
-            cmd.Parameters.Add("KAISYA", mintKaisya)
-            cmd.Parameters.Add("TANTO", lngInTanto_F)
-            cmd.Parameters.Add("S_DATE_F", intInS_Date_F)
-            cmd.Parameters.Add("S_DATE_T", intInS_Date_T)
-            Dim da As New OracleDataAdapter(cmd)
-            da.Fill(dtbTable)
+            clsCommDB.psbSQL_Fill(mcnnMate, "SELECT * FROM SIFTTR" &
+                                  " WHERE KAISYA = :KAISYA AND TANTO = :TANTO AND S_DATE BETWEEN :S_DATE_F AND :S_DATE_T" &
+                                  " ORDER BY S_DATE", dtbTable,
+                                  "KAISYA", mintKaisya, "TANTO", lngInTanto_F, "S_DATE_F", intInS_Date_F, "S_DATE_T", intInS_Date_T)
             Return True
         Catch ex As Exception
             Return False
@@ -112,7 +106,7 @@ Public Class clsSIFTTR
             cmd.Transaction = mtrnOracle
             cmd.Parameters.Add("DELDATE", mobjcommDB.mintSYSDATE)
             cmd.Parameters.Add("TNMTNO", mintTNMTNO)
-            cmd.Parameters.Add("PGMID", fncText(mstrPGMID))
+            cmd.Parameters.Add("PGMID", clsCommDB.pfcText(mstrPGMID))
             cmd.Parameters.Add("KAISYA", mintKaisya)
             cmd.Parameters.Add("TANTO", lngInTanto_F)
             cmd.Parameters.Add("S_DATE_F", intInS_Date_F)
@@ -134,8 +128,8 @@ Public Class clsSIFTTR
             cmd.Parameters.Add("TANTO", mlngTANTO)
             If blnData Then
                 With mudtSIFTTR(0)
-                    cmd.Parameters.Add("CD_TEXT", fncText(.mstrCD_TEXT))
-                    cmd.Parameters.Add("CD_TEXT_J", fncText(.mstrCD_TEXT_J))
+                    cmd.Parameters.Add("CD_TEXT", clsCommDB.pfcText(.mstrCD_TEXT))
+                    cmd.Parameters.Add("CD_TEXT_J", clsCommDB.pfcText(.mstrCD_TEXT_J))
                     cmd.Parameters.Add("SFLAG_J", .mintSFLAG_J)
                     cmd.Parameters.Add("SK_TIME", .mintSK_TIME)
                     cmd.Parameters.Add("TK_TIME", .mintTK_TIME)
@@ -159,19 +153,13 @@ Public Class clsSIFTTR
                     cmd.Parameters.Add("EAR_HOURS", .mdecEAR_HOURS)
                 End With
                 cmd.Parameters.Add("TNMTNO", mintTNMTNO)
-                cmd.Parameters.Add("PGMID", fncText(mstrPGMID))
+                cmd.Parameters.Add("PGMID", clsCommDB.pfcText(mstrPGMID))
             End If
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
             Return False
         End Try
-    End Function
-
-    '/* 空の文字列は ' ' で書く (Oracle では '' が NULL になり NOT NULL 列に入らない) */
-    Private Function fncText(ByVal strText As String) As String
-        If strText Is Nothing OrElse strText = "" Then Return " "
-        Return strText
     End Function
 
 End Class

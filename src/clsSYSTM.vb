@@ -23,11 +23,8 @@ Public Class clsSYSTM
     Public Function fncシステム_get() As Boolean
         Try
             Dim dtb As New DataTable
-            Dim cmd As New OracleCommand("SELECT HAJIME, SIME FROM SYSTM WHERE KAISYA = :KAISYA", mcnnMate)
-            cmd.BindByName = True
-            cmd.Parameters.Add("KAISYA", mudtSYSTM(0).mintKAISYA)
-            Dim da As New OracleDataAdapter(cmd)
-            da.Fill(dtb)
+            clsCommDB.psbSQL_Fill(mcnnMate, "SELECT HAJIME, SIME FROM SYSTM WHERE KAISYA = :KAISYA", dtb,
+                                  "KAISYA", mudtSYSTM(0).mintKAISYA)
             If dtb.Rows.Count = 0 Then Return False
 
             mudtSYSTM(0).mintHAJIME = CInt(dtb.Rows(0)("HAJIME"))

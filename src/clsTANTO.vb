@@ -27,12 +27,8 @@ Public Class clsTANTO
     Public Function fncTANTO_Check() As Boolean
         Try
             Dim dtb As New DataTable
-            Dim cmd As New OracleCommand("SELECT NAME, PASSWORD, TLEVEL FROM TANTO WHERE KAISYA = :KAISYA AND CD = :CD", mcnnMate)
-            cmd.BindByName = True
-            cmd.Parameters.Add("KAISYA", mintKAISYA)
-            cmd.Parameters.Add("CD", mlngCD)
-            Dim da As New OracleDataAdapter(cmd)
-            da.Fill(dtb)
+            clsCommDB.psbSQL_Fill(mcnnMate, "SELECT NAME, PASSWORD, TLEVEL FROM TANTO WHERE KAISYA = :KAISYA AND CD = :CD", dtb,
+                                  "KAISYA", mintKAISYA, "CD", mlngCD)
             If dtb.Rows.Count = 0 Then Return False
 
             mstrTANTO_Name = Trim(CStr(dtb.Rows(0)("NAME")))
@@ -52,12 +48,8 @@ Public Class clsTANTO
     Public Function fnc担当者_get() As Boolean
         Try
             Dim dtb As New DataTable
-            Dim cmd As New OracleCommand("SELECT TENPO, SALARY FROM TANTO WHERE KAISYA = :KAISYA AND CD = :CD", mcnnMate)
-            cmd.BindByName = True
-            cmd.Parameters.Add("KAISYA", mudtTANTO(0).mintKAISYA)
-            cmd.Parameters.Add("CD", mudtTANTO(0).mlngCD)
-            Dim da As New OracleDataAdapter(cmd)
-            da.Fill(dtb)
+            clsCommDB.psbSQL_Fill(mcnnMate, "SELECT TENPO, SALARY FROM TANTO WHERE KAISYA = :KAISYA AND CD = :CD", dtb,
+                                  "KAISYA", mudtTANTO(0).mintKAISYA, "CD", mudtTANTO(0).mlngCD)
             If dtb.Rows.Count = 0 Then Return False
 
             mudtTANTO(0).mintTENPO = CInt(dtb.Rows(0)("TENPO"))
@@ -71,14 +63,9 @@ Public Class clsTANTO
     '/* 会社 mintKAISYA の担当者 lngCD_F ～ lngCD_T を dtbTable に (CD, NAME, TENPO, SALARY) */
     Public Function FncTANTO_DataTable_Get_3(ByVal dtbTable As DataTable, ByVal lngCD_F As Long, ByVal lngCD_T As Long) As Boolean
         Try
-            Dim cmd As New OracleCommand("SELECT CD, NAME, TENPO, SALARY FROM TANTO" &
-                                         " WHERE KAISYA = :KAISYA AND CD BETWEEN :CD_F AND :CD_T ORDER BY CD", mcnnMate)
-            cmd.BindByName = True
-            cmd.Parameters.Add("KAISYA", mintKAISYA)
-            cmd.Parameters.Add("CD_F", lngCD_F)
-            cmd.Parameters.Add("CD_T", lngCD_T)
-            Dim da As New OracleDataAdapter(cmd)
-            da.Fill(dtbTable)
+            clsCommDB.psbSQL_Fill(mcnnMate, "SELECT CD, NAME, TENPO, SALARY FROM TANTO" &
+                                  " WHERE KAISYA = :KAISYA AND CD BETWEEN :CD_F AND :CD_T ORDER BY CD", dtbTable,
+                                  "KAISYA", mintKAISYA, "CD_F", lngCD_F, "CD_T", lngCD_T)
             Return True
         Catch ex As Exception
             Return False

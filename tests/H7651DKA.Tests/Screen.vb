@@ -111,7 +111,7 @@ Public NotInheritable Class Screen
         For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).ToList()
             If frmOpen Is Form OrElse Not frmOpen.Visible OrElse Not frmOpen.Modal OrElse Not mhstOpen.Add(frmOpen) Then Continue For
             Dim fldText As FieldInfo = frmOpen.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Seen.Add(If(fldText Is Nothing, frmOpen.GetType().Name, CStr(fldText?.GetValue(frmOpen))))
+            Seen.Add(If(fldText Is Nothing, frmOpen.GetType().Name, CStr(fldText.GetValue(frmOpen))))
             If Answers.Count > 0 Then
                 Answers.Dequeue()(frmOpen)
             ElseIf fldText IsNot Nothing AndAlso frmOpen.CancelButton Is Nothing Then
