@@ -840,7 +840,7 @@ Public Class Template1
         CellStyle66.Border = Border33
         CellStyle66.DisabledBackColor = System.Drawing.Color.WhiteSmoke
         CellStyle66.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        CellStyle66.ForeColor = System.Drawing.Color.White
+        CellStyle66.ForeColor = System.Drawing.Color.Black
         CellStyle66.Format = "00"
         CellStyle66.ImeMode = System.Windows.Forms.ImeMode.Disable
         CellStyle66.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleRight

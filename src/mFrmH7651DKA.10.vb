@@ -167,7 +167,7 @@ Partial Public Class mFrmH7651DKA
 
 	''' <summary>
 	''' The query range and staff code come from the globals set before this call. Rows are merged
-	''' only when the fetch returns True.
+	''' only when the fetch returns True; a failed fetch or merge is told to the operator.
 	''' </summary>
 	Private Sub subSIFT_TR_GET()
 		Dim dtbWork As New DataTable
@@ -188,13 +188,15 @@ Partial Public Class mFrmH7651DKA
                 If .FncSQL_DataTable_Data_Get_H7651DK(dtbWork) Then
                     ' This updates rows already in gdtbSIFTTR and never adds new ones.
                     subSIFTMF_To_gdtbSIFTTR(dtbWork)
+                Else
+                    MsgBox("勤怠データーを読み込めませんでした")
                 End If
 
                 ''履歴No.136 @データを取得しない @修正 @20040615 End
 			End With
 			
 		Catch exRecept
-			
+			MsgBox("勤怠データーを読み込めませんでした")
 		End Try
 		
 	End Sub

@@ -369,7 +369,7 @@ Partial Class mFrmH7651DKA
         Me.txtJ_OVE_TIME_S.NnsErrValue = False
         Me.txtJ_OVE_TIME_S.NnsExitCheck = True
         Me.txtJ_OVE_TIME_S.NnsFormat = "0.0"
-        Me.txtJ_OVE_TIME_S.NnsMaxByte = 3
+        Me.txtJ_OVE_TIME_S.NnsMaxByte = 5
         Me.txtJ_OVE_TIME_S.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 65536})
         Me.txtJ_OVE_TIME_S.NnsMinValue = New Decimal(New Integer() {9999, 0, 0, -2147418112})
         Me.txtJ_OVE_TIME_S.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMBER

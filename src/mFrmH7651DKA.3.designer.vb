@@ -315,7 +315,7 @@ Partial Class mFrmH7651DKA
         Me.txtABS_TIME_S.NnsExitCheck = True
         Me.txtABS_TIME_S.NnsFormat = "0.00"
         Me.txtABS_TIME_S.NnsMaxByte = 6
-        Me.txtABS_TIME_S.NnsMaxValue = New Decimal(New Integer() {999, 0, 0, 0})
+        Me.txtABS_TIME_S.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 131072})
         Me.txtABS_TIME_S.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtABS_TIME_S.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Number
         Me.txtABS_TIME_S.NnsMsg = "入力は 0-999.99 です。"

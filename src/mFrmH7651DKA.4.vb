@@ -241,10 +241,10 @@ Partial Public Class mFrmH7651DKA
         ' updates when it accepts a staff member. The loop below reads it back with CLng.
         CntHP.mcntHP_NAME(8) = CStr(glngIni担当者)
 
-        ' This loop ends only once the header holds a positive staff code. Each pass with an
+        ' This loop ends only once the header holds a registered staff code. Each pass with an
         ' unregistered code reopens the staff lookup, so the screen cannot continue with a code of
-        ' 0 or less.
-        Do While CLng(CntHP.mcntHP_NAME(8)) <= 0
+        ' 0 or less, or with one that subGetTanto marked 担当者未登録.
+        Do While CLng(CntHP.mcntHP_NAME(8)) <= 0 OrElse CntHP.mcntHP_NAME(9) = "担当者未登録"
             Call subGetTanto(False)
         Loop
 
@@ -398,7 +398,7 @@ Partial Public Class mFrmH7651DKA
                 Case 17
                     Dim FrmH7651DKA As New FrmH7651DKA_設定
                     FrmH7651DKA.ShowDialog()
-                    FrmH7651DKA = Nothing
+                    FrmH7651DKA.Dispose()
                     ' If Shift is released while the dialog has focus, the KeyUp goes to the
                     ' dialog and not to this form, so page 1 of the key panel is restored here.
                     Call Me.CntFP.cntsubFP_Disp(1)
@@ -406,7 +406,7 @@ Partial Public Class mFrmH7651DKA
             Exit Sub
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
     End Sub
@@ -533,6 +533,8 @@ Partial Public Class mFrmH7651DKA
                                 Call subTANTO_OK(lngBUMON_Tanto)
                             Else
                                 MessageBox.Show("パスワードが違います。担当者入力できません", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                                ' The refused code leaves the header, which shows the accepted staff member again.
+                                CntHP.mcntHP_NAME(8) = Format(glngIni担当者.ToString("00000"))
                                 ' The lookup reopens from inside this call. Each wrong password
                                 ' therefore nests another subHome_Key_Down and subGetTanto, until
                                 ' a staff member is accepted or the lookup returns without a

@@ -326,6 +326,7 @@ Partial Public Class mFrmH7651DKA
             'ログ出力
             gobjCommDB.psbログ出力(gstrPGMID & ",勤怠データーを削除しました。 担当者:" & glngIni担当者)
         Else            '----------------------------------------------------------------------------------
+            mTranOracle.Rollback()
             MsgBox("削除できませんでした")
             '---------------------
             'ログ出力
@@ -416,6 +417,7 @@ Partial Public Class mFrmH7651DKA
 
 
         Else            '----------------------------------------------------------------------------------
+            mTranOracle.Rollback()
             '---------------------
             'ログ出力
             gobjCommDB.psbログ出力(gstrPGMID & ",勤怠データーシフトマスターを登録できませんでした。 担当者:" & glngIni担当者)

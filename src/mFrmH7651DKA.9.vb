@@ -193,6 +193,8 @@ Partial Public Class mFrmH7651DKA
                 '担当者にフォーカス
                 Me.txt担当者.Focus()
                 Me.txt担当者.SelectAll()
+                gblnTantoCheckOk = False
+                Exit Sub
             Else
                 Me.lblTenpoCD.Text = Format(.mudtTANTO(0).mintTENPO, "0")
                 Me.txtKubnCD.Text = Format(.mudtTANTO(0).mintSALARY, "0")
@@ -207,8 +209,7 @@ Partial Public Class mFrmH7651DKA
                 End Select
             End If
 
-            ' This is reached after either branch, so the check counts as passed once the code
-            ' exists, even if the details failed to load.
+            ' This is reached only when the code exists and its details loaded.
             gblnTantoCheckOk = True
 
         End With

@@ -446,8 +446,10 @@ Partial Public Class mFrmH7651DKA
                         ' hours.
                         If CInt(RowTR.Item("予定労働時間")) <> CInt(RowTR.Item("結果労働時間")) Then
                             celCell.Style.Font = gsfntBold
+                            gsfntRegular.Dispose()
                         Else
                             celCell.Style.Font = gsfntRegular
+                            gsfntBold.Dispose()
                         End If
 
                     Case 999

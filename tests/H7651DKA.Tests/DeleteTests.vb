@@ -28,14 +28,20 @@ Public Class DeleteTests
     End Sub
 
     <Fact>
-    Public Sub Delete_FailureSaysSo()
+    Public Sub Delete_FailureSaysSoAndUndoesTheDays_TheNextOneWorks()
         Using scr As Screen = New Screen(setSettings:=Sub(xml) xml.Xml実行チェック = True).Show()
             scr.Open(1)
-            Screen.Execute("DROP TABLE SIFTTR")
+            Screen.Execute(Screen.RefuseMonthlyRecord)
             scr.Answers.Enqueue(Screen.Answer(DialogResult.Yes))
             scr.Press(5)
             Assert.Equal({"削除します。" & vbCrLf & "  処理を続行していいいですか？" & vbCrLf & vbCrLf & "  はい=続行　いいえ=終了 ", "削除できませんでした"}, scr.Seen)
-            Assert.Equal(0L, Screen.Query("SELECT DELDATE FROM SIFTMR WHERE TANTO = 1").Rows(0)("DELDATE"))
+            Assert.Equal(0, Screen.Query("SELECT * FROM SIFTTR WHERE DELDATE <> 0").Rows.Count)
+
+            Screen.Execute("DROP TRIGGER Refuse")
+            scr.Open(1)
+            scr.Answers.Enqueue(Screen.Answer(DialogResult.Yes))
+            scr.Press(5)
+            Assert.NotEqual(0L, Screen.Query("SELECT DELDATE FROM SIFTMR WHERE TANTO = 1").Rows(0)("DELDATE"))
         End Using
     End Sub
 

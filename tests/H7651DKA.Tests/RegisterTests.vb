@@ -38,6 +38,24 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
+    Public Sub Register_FailureUndoesTheDays_TheNextOneWorks()
+        Using scr As Screen = New Screen().Show()
+            scr.Open(1)
+            Screen.Execute(Screen.RefuseMonthlyRecord)
+            scr.EditCell(0, "SK_TIME_J", "830")
+            scr.Press(12)
+            Assert.Equal(3, Screen.Query(DaysOfStaff1).Rows.Count)
+            Assert.Equal(900L, Screen.Query(DaysOfStaff1).Rows(0)("SK_TIME_J"))
+
+            Screen.Execute("DROP TRIGGER Refuse")
+            scr.Open(1)
+            scr.EditCell(0, "SK_TIME_J", "830")
+            scr.Press(12)
+            Assert.Equal(830L, Screen.Query(DaysOfStaff1).Rows(0)("SK_TIME_J"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Register_RefusesACellInError()
         Using scr As Screen = New Screen().Show()
             scr.Open(1)

@@ -37,6 +37,9 @@ Public NotInheritable Class Screen
         "UPDATE SIFTTR SET CD_TEXT_J = 'A', SK_TIME_J = 900, TK_TIME_J = 1800, BK1_ST_J = 1200, BK1_ED_J = 1300 WHERE S_DATE = {0}01;" &
         "UPDATE SIFTTR SET CD_TEXT_J = 'A', SK_TIME_J = 830, TK_TIME_J = 1900, BK1_ST_J = 1200, BK1_ED_J = 1300 WHERE S_DATE = {0}02;"
 
+    ' A database that refuses every change of a monthly record, until DROP TRIGGER Refuse.
+    Public Const RefuseMonthlyRecord As String = "CREATE TRIGGER Refuse BEFORE UPDATE ON SIFTMR BEGIN SELECT RAISE(ABORT, 'refused'); END"
+
     Public Form As mFrmH7651DKA
     Public ReadOnly Seen As New List(Of String)
     Public ReadOnly Answers As New Queue(Of Action(Of Form))

@@ -9,13 +9,19 @@ Public Class SignInTests
             Assert.Equal("1", scr.Header.mcntHP_NAME(8))
             Assert.Equal("山田", scr.Header.mcntHP_NAME(9))
 
-            ' Shift+F1: staff 2 has a password; a wrong one reopens the lookup.
+            ' Shift+F1: staff 2 has a password; a wrong one reopens the lookup, and leaving it keeps
+            ' staff 1.
             For Each ans In {Screen.ChooseStaff(2), Screen.TypePassword("999"), Screen.Answer(DialogResult.OK),
-                             Screen.ChooseStaff(2), Screen.TypePassword("1234")}
+                             Screen.Answer(DialogResult.Cancel)}
                 scr.Answers.Enqueue(ans)
             Next
             scr.Press(13)
-            Assert.Equal({"FrmMs_Get", "FrmMs_Get", "FrmPassWord", "パスワードが違います。担当者入力できません", "FrmMs_Get", "FrmPassWord"}, scr.Seen)
+            Assert.Equal({"00001", "山田"}, {scr.Header.mcntHP_NAME(8), scr.Header.mcntHP_NAME(9)})
+
+            scr.Answers.Enqueue(Screen.ChooseStaff(2))
+            scr.Answers.Enqueue(Screen.TypePassword("1234"))
+            scr.Press(13)
+            Assert.Equal({"FrmMs_Get", "FrmMs_Get", "FrmPassWord", "パスワードが違います。担当者入力できません", "FrmMs_Get", "FrmMs_Get", "FrmPassWord"}, scr.Seen)
             Assert.Equal("00002", scr.Header.mcntHP_NAME(8))
             Assert.Equal("佐藤", scr.Header.mcntHP_NAME(9))
             scr.Press(1)
