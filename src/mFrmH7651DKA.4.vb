@@ -533,7 +533,8 @@ Partial Public Class mFrmH7651DKA
                                 Call subTANTO_OK(lngBUMON_Tanto)
                             Else
                                 MessageBox.Show("パスワードが違います。担当者入力できません", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                                ' The refused code leaves the header, which shows the accepted staff member again.
+                                ' The refused code leaves the header, which shows the accepted staff
+                                ' member again.
                                 CntHP.mcntHP_NAME(8) = Format(glngIni担当者.ToString("00000"))
                                 ' The lookup reopens from inside this call. Each wrong password
                                 ' therefore nests another subHome_Key_Down and subGetTanto, until
