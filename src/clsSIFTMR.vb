@@ -138,7 +138,7 @@ Public Class clsSIFTMR
     End Function
 
     '/* レコードを消す */
-    Public Function FncSIFTMR_Erace_Syori_No() As Boolean
+    Public Function FncSIFTMR_Erase_Syori_No() As Boolean
         Dim cmd As New OracleCommand("DELETE FROM SIFTMR WHERE KAISYA = :KAISYA AND SYYMM = :SYYMM AND TANTO = :TANTO", mcnnMate)
         Return fncExec(cmd, False)
     End Function

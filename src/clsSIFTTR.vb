@@ -91,7 +91,7 @@ Public Class clsSIFTTR
     End Function
 
     '/* mintSdate, mlngTANTO の行を消す */
-    Public Function FncSiftTR_Erace_H7651DK() As Boolean
+    Public Function FncSiftTR_Erase_H7651DK() As Boolean
         Dim cmd As New OracleCommand("DELETE FROM SIFTTR WHERE KAISYA = :KAISYA AND S_DATE = :S_DATE AND TANTO = :TANTO", mcnnMate)
         Return fncExec(cmd, False)
     End Function

@@ -12,7 +12,7 @@ Partial Public Class mFrmH7651DKA
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub MrsSIFTMF_CellEnter(sender As Object, e As CellEventArgs) Handles MrsSIFT.CellEnter
+    Private Sub MrsSIFT_CellEnter(sender As Object, e As CellEventArgs) Handles MrsSIFT.CellEnter
 
         ' While gblnCellErr is set, entering one of the input cells sends focus back to the
         ' position held in gintNextRow and gstrNextCell, so moving to another of these cells
@@ -108,7 +108,7 @@ Partial Public Class mFrmH7651DKA
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub MrsSIFTMF_CellValueChanged(sender As Object, e As GrapeCity.Win.MultiRow.CellEventArgs) Handles MrsSIFT.CellValueChanged
+    Private Sub MrsSIFT_CellValueChanged(sender As Object, e As GrapeCity.Win.MultiRow.CellEventArgs) Handles MrsSIFT.CellValueChanged
 
         ' Colour rules after a change: zero fades to white (silver for JOB_HOURS), nonzero is
         ' black, and actual times that differ from the planned row value turn red. CellEnter

@@ -345,7 +345,7 @@ Partial Public Class mFrmH7651DKA
 
     '==================================チェック関数==================================
 
-    Private Sub MrsSIFTMF_CellContentClick(ByVal sender As Object, _
+    Private Sub MrsSIFT_CellContentClick(ByVal sender As Object, _
                                            ByVal e As GrapeCity.Win.MultiRow.CellEventArgs) _
                                            Handles MrsSIFT.CellContentClick
 
@@ -420,36 +420,36 @@ Partial Public Class mFrmH7651DKA
     '          (2)  SIFTTR
     Private Sub SubLine_Display_Main(ByVal intPos As Integer, ByVal intRow As Integer, ByRef RowTR As System.Data.DataRow)
 
-        ' All display updates are skipped unless gblnNon_Compute_Disp is True. Only intPos 101 and
+        ' All display updates are skipped unless gblnCompute_Disp is True. Only intPos 101 and
         ' 999 do anything; other values fall through.
-        If gblnNon_Compute_Disp = True Then
+        If gblnCompute_Disp = True Then
 
             With MrsSIFT
 
                 Select Case intPos
 
                     Case 101
-                        Dim gsfntBold As Font
-                        Dim gsfntRegular As Font
+                        Dim fntBold As Font
+                        Dim fntRegular As Font
                         Dim celCell As Cell
-                        Dim gsfntBase As Font
+                        Dim fntBase As Font
 
                         celCell = .Item(intRow, "JOB_HOURS")
                         ' The base font comes from InheritedStyle, so the bold and regular copies
                         ' keep the cell's effective face and size.
-                        gsfntBase = celCell.InheritedStyle.Font
-                        gsfntBold = New Font(gsfntBase, FontStyle.Bold)
-                        gsfntRegular = New Font(gsfntBase, FontStyle.Regular)
+                        fntBase = celCell.InheritedStyle.Font
+                        fntBold = New Font(fntBase, FontStyle.Bold)
+                        fntRegular = New Font(fntBase, FontStyle.Regular)
 
 
                         ' JOB_HOURS is bold whenever the result hours differ from the scheduled
                         ' hours.
                         If CInt(RowTR.Item("予定労働時間")) <> CInt(RowTR.Item("結果労働時間")) Then
-                            celCell.Style.Font = gsfntBold
-                            gsfntRegular.Dispose()
+                            celCell.Style.Font = fntBold
+                            fntRegular.Dispose()
                         Else
-                            celCell.Style.Font = gsfntRegular
-                            gsfntBold.Dispose()
+                            celCell.Style.Font = fntRegular
+                            fntBold.Dispose()
                         End If
 
                     Case 999

@@ -530,7 +530,7 @@ Partial Public Class mFrmH7651DKA
 
                 Case 2
                     subgdtbSiftTR_To_mudtSift(wrowSIFT)
-                    If gobjSIFTTR.FncSiftTR_Erace_H7651DK Then
+                    If gobjSIFTTR.FncSiftTR_Erase_H7651DK Then
                         If gobjSIFTTR.FncSiftTR_Insert_H7651DK Then
                         Else
                             FncSIFT_TR_Out_Go = False

@@ -187,7 +187,7 @@ Partial Public Class mFrmH7651DKA
                 ''履歴No.136 @データを取得しない @修正 @20040615 Start
                 If .FncSQL_DataTable_Data_Get_H7651DK(dtbWork) Then
                     ' This updates rows already in gdtbSIFTTR and never adds new ones.
-                    subSIFTMF_To_gdtbSIFTTR(dtbWork)
+                    subSIFTTR_To_gdtbSIFTTR(dtbWork)
                 Else
                     MsgBox("勤怠データーを読み込めませんでした")
                 End If
@@ -204,7 +204,7 @@ Partial Public Class mFrmH7651DKA
 	''' <summary>
 	''' This merges fetched shift records into gdtbSIFTTR, keyed by S_DATE.
 	''' </summary>
-	Private Sub subSIFTMF_To_gdtbSIFTTR(ByVal dtbWork As DataTable)
+	Private Sub subSIFTTR_To_gdtbSIFTTR(ByVal dtbWork As DataTable)
 		Dim intIdxmf As Integer
 		Dim intIdxtr As Integer
 		Dim drSwork As DataRow
@@ -318,15 +318,15 @@ Partial Public Class mFrmH7651DKA
 		MrsSIFT.RowCount = gdtbSIFTTR.Rows.Count + 1
 		
 		'マルチロウへのデータ移送
-		gblnNon_Compute_Disp = False '計算クラス禁止
+		gblnCompute_Disp = False '計算クラス禁止
 		For intIdx = 0 To gdtbSIFTTR.Rows.Count - 1
 			'列の設定
 			drTR = gdtbSIFTTR.Rows(intIdx)
 			intRow = intIdx
 			'行の設定
-			SubMesSIFT_Line_Set(intRow, drTR)
+			SubMrsSIFT_Line_Set(intRow, drTR)
 			'行の計算
-			SubMesSIFT_Line_Cumpute(intRow, drTR)
+			SubMrsSIFT_Line_Compute(intRow, drTR)
 			
 		Next 
 
@@ -339,7 +339,7 @@ Partial Public Class mFrmH7651DKA
 		MrsSIFT.Focus()
 		' The cursor starts on the first row's CD_TEXT cell.
 		MrsSIFT.CurrentCellPosition = New CellPosition(0, "CD_TEXT")
-		gblnNon_Compute_Disp = True '計算クラス禁止解除
+		gblnCompute_Disp = True '計算クラス禁止解除
 		'労働計表示
 		Sub労働計_Disp()
 		Refresh()
@@ -348,7 +348,7 @@ Partial Public Class mFrmH7651DKA
 	''' <summary>
 	''' This fills one grid row from its table row and marks an edited planned work time in red.
 	''' </summary>
-	Private Sub SubMesSIFT_Line_Set(ByVal intRow As Integer, ByVal RowTR As DataRow)
+	Private Sub SubMrsSIFT_Line_Set(ByVal intRow As Integer, ByVal RowTR As DataRow)
 		
 		'行の色を初期化
 		MrsSIFT(intRow, "SK_TIME_J").Style.ForeColor = System.Drawing.Color.Black
@@ -414,14 +414,14 @@ Partial Public Class mFrmH7651DKA
 		Sub結果労働時間(intRow, RowTR)
 		
 		'詳細行の表示
-		SubLine_Display_Main(eSheet.WORK_Renamed, intRow, RowTR)
+		SubLine_Display_Main(eSheet.WORK, intRow, RowTR)
 		
 	End Sub
 	
 	'再計算Mrow初期処理　@20040801
-	Private Sub SubMesSIFT_Line_Cumpute(ByVal intRow As Integer, ByVal RowTR As DataRow)
+	Private Sub SubMrsSIFT_Line_Compute(ByVal intRow As Integer, ByVal RowTR As DataRow)
 		
-		' This runs for each row right after SubMesSIFT_Line_Set, so the cells it reads are
+		' This runs for each row right after SubMrsSIFT_Line_Set, so the cells it reads are
 		' already filled.
 		Sub勤務分(intRow, RowTR)
 		Sub休憩分(intRow, RowTR)

@@ -146,11 +146,11 @@ Partial Public Class mFrmH7651DKA
 
     ''' <summary>
     ''' intPos selects which recalculations run, and positions not listed change nothing. Nothing
-    ''' runs while gblnNon_Compute_Disp is False.
+    ''' runs while gblnCompute_Disp is False.
     ''' </summary>
     Private Sub SubLine_Compute_Main(ByVal intPos As Integer, ByVal intRow As Integer, ByRef RowTR As DataRow)
         'コンピュータ
-        If gblnNon_Compute_Disp = False Then Exit Sub
+        If gblnCompute_Disp = False Then Exit Sub
         Select Case intPos
             Case 1
                 Sub予定労働時間(intRow, RowTR)

@@ -321,7 +321,7 @@ Partial Public Class mFrmH7651DKA
                 Case 2
                     ' An erase failure skips the insert and returns False. A type outside 0 to 2
                     ' writes nothing and returns True.
-                    If .FncSIFTMR_Erace_Syori_No() = True Then
+                    If .FncSIFTMR_Erase_Syori_No() = True Then
                         blnRtn = .FncSIFTMR_Insert_Syori_No()
                     Else
                         blnRtn = False

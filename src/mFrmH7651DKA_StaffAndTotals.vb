@@ -55,7 +55,7 @@ Partial Public Class mFrmH7651DKA
         CntFP.cntsubFP_Disp(1)
     End Sub
 
-    Private Sub subTantoUoDown_Get(intUpDown As Integer)
+    Private Sub subTantoUpDown_Get(intUpDown As Integer)
         Dim i As Integer
         Dim dt As DataRow       'データテーブルのローを取得
         Dim lngTanto As Long
@@ -218,11 +218,11 @@ Partial Public Class mFrmH7651DKA
     Private Sub subgdtbsift_New_set()
         Dim intDate As Integer
         Dim intCount As Integer
-        Dim dblDay As DateTime
-        Dim dblWeek As DateTime
-        Dim dblMonth As DateTime
+        Dim dtmDateS As DateTime
+        Dim dtmDay As DateTime
+        Dim dtmDateE As DateTime
         Dim dr As DataRow
-        Dim dvwTest As DataView
+        Dim dvwSIFTTR As DataView
         Dim dtb As DataTable
         Dim rowv As DataRowView
 
@@ -247,26 +247,26 @@ Partial Public Class mFrmH7651DKA
             gintYYMM = CInt(Replace(Me.txtYYYYMM.Text, "/", ""))
 
             ' The yyyymmdd integer is formatted as yyyy/mm/dd so that CDate can parse it.
-            dblDay = CDate(Format(gintDateS, "0000/00/00"))
-            dblMonth = CDate(Format(gintDateE, "0000/00/00"))
+            dtmDateS = CDate(Format(gintDateS, "0000/00/00"))
+            dtmDateE = CDate(Format(gintDateE, "0000/00/00"))
 
         End With
         gdtbSIFTTR.Clear()
 
         ' There are at most 32 days. The loop stops after gintDateE is passed.
         For intCount = 0 To 31
-            dblWeek = dblDay.AddDays(intCount)
+            dtmDay = dtmDateS.AddDays(intCount)
 
-            If dblWeek > dblMonth Then
+            If dtmDay > dtmDateE Then
                 Exit For
             End If
 
             dr = gdtbSIFTTR.NewRow
 
-            dr("YYYYMMDD") = Format(dblWeek, "yyyyMMdd")
-            dr("DD") = Format(dblWeek, "dd")
+            dr("YYYYMMDD") = Format(dtmDay, "yyyyMMdd")
+            dr("DD") = Format(dtmDay, "dd")
             ' The weekday abbreviation follows the current culture.
-            dr("YOUBI") = Format(dblWeek, "ddd")
+            dr("YOUBI") = Format(dtmDay, "ddd")
 
             gdtbSIFTTR.Rows.Add(dr)
 
@@ -274,11 +274,11 @@ Partial Public Class mFrmH7651DKA
 
         ' The field is replaced by a new sorted DataTable. Any reference still held to the old
         ' table sees it emptied by the Clear below.
-        dvwTest = gdtbSIFTTR.DefaultView
+        dvwSIFTTR = gdtbSIFTTR.DefaultView
         dtb = gdtbSIFTTR.Clone
-        dvwTest.Sort = " YYYYMMDD "
+        dvwSIFTTR.Sort = " YYYYMMDD "
 
-        For Each rowv In dvwTest
+        For Each rowv In dvwSIFTTR
             dtb.ImportRow(rowv.Row)
         Next
 

@@ -354,7 +354,7 @@ Partial Public Class mFrmH7651DKA
                     sub初期化()
                 Case 9
                     ' -1 steps to the previous staff member (F9) and 1 steps to the next (F10).
-                    Call subTantoUoDown_Get(-1)
+                    Call subTantoUpDown_Get(-1)
                     Call subTantoUpDown(txt担当者.Text)
                     txt担当者.Focus()
                     txt担当者.SelectAll()
@@ -364,7 +364,7 @@ Partial Public Class mFrmH7651DKA
                     '/* 次の項目へ */
                     Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
                 Case 10
-                    Call subTantoUoDown_Get(1)
+                    Call subTantoUpDown_Get(1)
                     Call subTantoUpDown(txt担当者.Text)
                     txt担当者.Focus()
                     txt担当者.SelectAll()
@@ -396,9 +396,9 @@ Partial Public Class mFrmH7651DKA
                     '０は必要ない
                     Call subHome_Key_Down(0)
                 Case 17
-                    Dim FrmH7651DKA As New FrmH7651DKA_設定
-                    FrmH7651DKA.ShowDialog()
-                    FrmH7651DKA.Dispose()
+                    Dim frm設定 As New FrmH7651DKA_設定
+                    frm設定.ShowDialog()
+                    frm設定.Dispose()
                     ' If Shift is released while the dialog has focus, the KeyUp goes to the
                     ' dialog and not to this form, so page 1 of the key panel is restored here.
                     Call Me.CntFP.cntsubFP_Disp(1)

@@ -64,7 +64,7 @@ Public Module modFrmH7651DKA
     Public gblnCellErr As Boolean
     Public gintNextRow As Integer
     Public gstrNextCell As String
-    Public gblnNon_Compute_Disp As Boolean
+    Public gblnCompute_Disp As Boolean
     Public gblnTanto_Cancel As Boolean
     Public gblnTantoCheckOk As Boolean
 
@@ -113,7 +113,7 @@ Public Module modFrmH7651DKA
 
     '/* 行表示の位置 (SubLine_Display_Main の intPos) */
     Public Enum eSheet
-        WORK_Renamed = 999
+        WORK = 999
     End Enum
 
     '/*-------------------------------------------------------------------------------

@@ -89,7 +89,7 @@ Public NotInheritable Class Screen
         gblnCellErr = False
         gblnTanto_Cancel = False
         gblnTantoCheckOk = False
-        gblnNon_Compute_Disp = False
+        gblnCompute_Disp = False
         tmrDialog.Start()
     End Sub
 
