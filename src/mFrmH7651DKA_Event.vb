@@ -16,7 +16,6 @@ Partial Public Class mFrmH7651DKA
         Dim dtrTR As System.Data.DataRow
         Dim strCellName As String = e.CellName
         Dim intTime As Integer
-        Dim intSt As Integer
 
         ' A failed time check below sets gblnCellErr. The next CellValidated call only clears it,
         ' with no formatting, colouring or recompute for that cell.
@@ -25,7 +24,7 @@ Partial Public Class mFrmH7651DKA
         Else
             ' Grid row i is read as row i of gdtbSIFTTR, so the grid and the table must keep the
             ' same order and count.
-            dtrTR = CType(gdtbSIFTTR.Rows(intRowIndex), System.Data.DataRow)
+            dtrTR = gdtbSIFTTR.Rows(intRowIndex)
 
             'グリッドセルチェック
             Select Case strCellName
@@ -110,7 +109,6 @@ Partial Public Class mFrmH7651DKA
                     End If
 
                 Case "BK1_ED_J"
-                    intSt = CInt(Val(Replace(CStr(MrsSIFT(intRowIndex, "BK1_ST_J").Value), ":", "")))
                     intTime = CInt(Val(Replace(CStr(MrsSIFT(intRowIndex, strCellName).Value), ":", "")))
                     If FncTime_Check(intTime) = True Then
                         MrsSIFT(intRowIndex, strCellName).Value = Format(intTime, "00:00")
@@ -155,7 +153,6 @@ Partial Public Class mFrmH7651DKA
                     End If
 
                 Case "BK2_ED_J"
-                    intSt = CInt(Val(Replace(CStr(MrsSIFT(intRowIndex, "BK2_ST_J").Value), ":", "")))
                     intTime = CInt(Val(Replace(CStr(MrsSIFT(intRowIndex, strCellName).Value), ":", "")))
                     If FncTime_Check(intTime) = True Then
                         MrsSIFT(intRowIndex, strCellName).Value = Format(intTime, "00:00")
@@ -178,7 +175,6 @@ Partial Public Class mFrmH7651DKA
                     End If
 
                 Case "TK_TIME_J"
-                    intSt = CInt(Val(Replace(CStr(MrsSIFT(intRowIndex, "SK_TIME_J").Value), ":", "")))
                     intTime = CInt(Val(Replace(CStr(MrsSIFT(intRowIndex, strCellName).Value), ":", "")))
                     If FncTime_Check(intTime) = True Then
                         MrsSIFT(intRowIndex, strCellName).Value = Format(intTime, "00:00")

@@ -171,7 +171,6 @@ Partial Public Class mFrmH7651DKA
 	''' </summary>
 	Private Sub subSIFT_TR_GET()
 		Dim dtbWork As New DataTable
-		Dim exRecept As Exception = Nothing
 		
 		'データ移送先のクリア
 		dtbWork.Clear()
@@ -195,7 +194,7 @@ Partial Public Class mFrmH7651DKA
                 ''履歴No.136 @データを取得しない @修正 @20040615 End
 			End With
 			
-		Catch exRecept
+		Catch
 			MsgBox("勤怠データーを読み込めませんでした")
 		End Try
 		
@@ -206,7 +205,6 @@ Partial Public Class mFrmH7651DKA
 	''' </summary>
 	Private Sub subSIFTTR_To_gdtbSIFTTR(ByVal dtbWork As DataTable)
 		Dim intIdxmf As Integer
-		Dim intIdxtr As Integer
 		Dim drSwork As DataRow
 		Dim drMwork As DataRow
 		Dim keys(0) As Object
@@ -300,10 +298,7 @@ Partial Public Class mFrmH7651DKA
 	''' </summary>
 	Private Sub subdtbSIFTTR_To_MrsSIFT()
 		Dim intIdx As Integer
-		Dim intRow As Integer
 		Dim drTR As DataRow
-		
-		intRow = 0  'Useなし
 		
 		'マルチロウの初期化
 		'UPGRADE_ISSUE: Control プロパティ mFrmH7651DKA.MrsSIFT.Visible はサポートされていない動作を返します。 状況については、'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="238"' をクリックしてください。
@@ -322,11 +317,10 @@ Partial Public Class mFrmH7651DKA
 		For intIdx = 0 To gdtbSIFTTR.Rows.Count - 1
 			'列の設定
 			drTR = gdtbSIFTTR.Rows(intIdx)
-			intRow = intIdx
 			'行の設定
-			SubMrsSIFT_Line_Set(intRow, drTR)
+			SubMrsSIFT_Line_Set(intIdx, drTR)
 			'行の計算
-			SubMrsSIFT_Line_Compute(intRow, drTR)
+			SubMrsSIFT_Line_Compute(intIdx, drTR)
 			
 		Next 
 

@@ -14,8 +14,6 @@ Partial Public Class mFrmH7651DKA
         Dim i As Integer
         Dim intTarget As Integer    '変更されたフォーカスの位置
 
-        Dim intRow As Integer = gdtbTanto.Rows.Count
-
         Dim dt As DataRow
         Dim lngTop As Long = 0
         Dim lngEnd As Long = 0
@@ -291,8 +289,6 @@ Partial Public Class mFrmH7651DKA
 
     Private Sub txtYYYYMM_Validated(sender As Object, e As EventArgs) _
            Handles txtYYYYMM.Validated
-        Dim lngTanto As Long
-        Dim dtb年月 As DateTime
 
         subgdtbTanto_Get()
 

@@ -54,7 +54,6 @@ Partial Public Class mFrmH7651DKA
         gobjSIFTMR.mobjcommDB = gobjCommDB
         gobjSNAME.mobjcommDB = gobjCommDB
 
-        gobjSNAME.mobjcommDB = gobjCommDB
         '/* システム日付時刻を取得する */
         gobjCommDB.pfcGetSysdate()
         gintSTART_Date = gobjCommDB.mintSYSDATE
@@ -535,7 +534,7 @@ Partial Public Class mFrmH7651DKA
                                 MessageBox.Show("パスワードが違います。担当者入力できません", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                                 ' The refused code leaves the header, which shows the accepted staff
                                 ' member again.
-                                CntHP.mcntHP_NAME(8) = Format(glngIni担当者.ToString("00000"))
+                                CntHP.mcntHP_NAME(8) = glngIni担当者.ToString("00000")
                                 ' The lookup reopens from inside this call. Each wrong password
                                 ' therefore nests another subHome_Key_Down and subGetTanto, until
                                 ' a staff member is accepted or the lookup returns without a
@@ -583,7 +582,7 @@ Partial Public Class mFrmH7651DKA
         Try
 
             '/* WINDOWES控える */
-            CntHP.mcntHP_NAME(8) = Format(lngTanto.ToString("00000"))
+            CntHP.mcntHP_NAME(8) = lngTanto.ToString("00000")
             CntHP.mcntHP_NAME(9) = gobjTanto.mstrTANTO_Name
             ' From here on, the chosen staff code and level replace the values read from local
             ' settings.
@@ -660,7 +659,6 @@ Partial Public Class mFrmH7651DKA
                 drowMEMORY("BK1_ED") = CInt(drowDB_DATA("BK1_ED"))
                 drowMEMORY("BK2_ST") = CInt(drowDB_DATA("BK2_ST"))
                 drowMEMORY("BK2_ED") = CInt(drowDB_DATA("BK2_ED"))
-                drowMEMORY("BK1_ST") = CInt(drowDB_DATA("BK1_ST"))
                 drowMEMORY("STD_TIME") = CInt(drowDB_DATA("STD_TIME"))
                 gdtbSIFTMF.Rows.Add(drowMEMORY)
                 '/* Ins処理を入れる */
