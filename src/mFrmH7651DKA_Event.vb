@@ -42,9 +42,9 @@ Partial Public Class mFrmH7651DKA
                     MrsSIFT(intRowIndex, strCellName).Value = gFncバイトカット(CStr(MrsSIFT(intRowIndex, strCellName).Value), 4)
                     SubLine_Compute_Main(2, intRowIndex, dtrTR) '再計算 Flag
                     SubLine_Display_Main(101, intRowIndex, dtrTR)  '画面表示処理(項目変更)
-                    ' CD_TEXT_J recomputes with flag 2 and refreshes the whole row through 999,
-                    ' whereas CD_TEXT uses flag 1.
-                    SubLine_Display_Main(999, intRowIndex, dtrTR)  '画面表示処理(項目変更)
+                    ' CD_TEXT_J recomputes with flag 2 and refreshes the whole row through
+                    ' eSheet.WORK, whereas CD_TEXT uses flag 1.
+                    SubLine_Display_Main(eSheet.WORK, intRowIndex, dtrTR)  '画面表示処理(項目変更)
                     Call Sub下部表示_Main()
 
                 Case "SFLAG_J"
@@ -52,7 +52,7 @@ Partial Public Class mFrmH7651DKA
                     ' both.
                     SubLine_Compute_Main(2, intRowIndex, dtrTR) '再計算 Flag
                     SubLine_Compute_Main(17, intRowIndex, dtrTR)
-                    SubLine_Display_Main(999, intRowIndex, dtrTR)
+                    SubLine_Display_Main(eSheet.WORK, intRowIndex, dtrTR)
 
 
                 Case "SK_TIME_J"
@@ -77,7 +77,7 @@ Partial Public Class mFrmH7651DKA
                         End If
 
                         SubLine_Compute_Main(3, intRowIndex, dtrTR) '再計算 Flag
-                        SubLine_Display_Main(999, intRowIndex, dtrTR)  '画面表示処理(項目変更)
+                        SubLine_Display_Main(eSheet.WORK, intRowIndex, dtrTR)  '画面表示処理(項目変更)
                     Else
                         ' gintNextRow and gstrNextCell record the cell that failed the check; the
                         ' value is left unformatted and the row is not recomputed.
@@ -101,7 +101,7 @@ Partial Public Class mFrmH7651DKA
                         End If
 
                         SubLine_Compute_Main(4, intRowIndex, dtrTR) '再計算 Flag
-                        SubLine_Display_Main(999, intRowIndex, dtrTR)  '画面表示処理(項目変更)
+                        SubLine_Display_Main(eSheet.WORK, intRowIndex, dtrTR)  '画面表示処理(項目変更)
                     Else
                         gblnCellErr = True
                         gintNextRow = intRowIndex
@@ -123,7 +123,7 @@ Partial Public Class mFrmH7651DKA
                         End If
 
                         SubLine_Compute_Main(5, intRowIndex, dtrTR) '再計算 Flag
-                        SubLine_Display_Main(999, intRowIndex, dtrTR)  '画面表示処理(項目変更)
+                        SubLine_Display_Main(eSheet.WORK, intRowIndex, dtrTR)  '画面表示処理(項目変更)
                     Else
                         gblnCellErr = True
                         gintNextRow = intRowIndex
@@ -145,7 +145,7 @@ Partial Public Class mFrmH7651DKA
                         End If
 
                         SubLine_Compute_Main(6, intRowIndex, dtrTR) '再計算 Flag
-                        SubLine_Display_Main(999, intRowIndex, dtrTR)  '画面表示処理(項目変更)
+                        SubLine_Display_Main(eSheet.WORK, intRowIndex, dtrTR)  '画面表示処理(項目変更)
                     Else
                         gblnCellErr = True
                         gintNextRow = intRowIndex
@@ -167,7 +167,7 @@ Partial Public Class mFrmH7651DKA
                         End If
 
                         SubLine_Compute_Main(7, intRowIndex, dtrTR) '再計算 Flag
-                        SubLine_Display_Main(999, intRowIndex, dtrTR)  '画面表示処理(項目変更)
+                        SubLine_Display_Main(eSheet.WORK, intRowIndex, dtrTR)  '画面表示処理(項目変更)
                     Else
                         gblnCellErr = True
                         gintNextRow = intRowIndex
@@ -189,7 +189,7 @@ Partial Public Class mFrmH7651DKA
                         End If
 
                         SubLine_Compute_Main(8, intRowIndex, dtrTR) '再計算 Flag
-                        SubLine_Display_Main(999, intRowIndex, dtrTR)  '画面表示処理(項目変更)
+                        SubLine_Display_Main(eSheet.WORK, intRowIndex, dtrTR)  '画面表示処理(項目変更)
                     Else
                         gblnCellErr = True
                         gintNextRow = intRowIndex
@@ -417,7 +417,7 @@ Partial Public Class mFrmH7651DKA
     Private Sub SubLine_Display_Main(ByVal intPos As Integer, ByVal intRow As Integer, ByRef RowTR As System.Data.DataRow)
 
         ' All display updates are skipped unless gblnCompute_Disp is True. Only intPos 101 and
-        ' 999 do anything; other values fall through.
+        ' eSheet.WORK do anything; other values fall through.
         If gblnCompute_Disp = True Then
 
             With MrsSIFT
@@ -448,7 +448,7 @@ Partial Public Class mFrmH7651DKA
                             fntBold.Dispose()
                         End If
 
-                    Case 999
+                    Case eSheet.WORK
                         ' The row figures are refreshed first, and Sub下部表示_Main runs last so the
                         ' bottom area reflects them.
                         Sub休憩超(intRow, RowTR)

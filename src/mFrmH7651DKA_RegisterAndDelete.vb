@@ -520,7 +520,7 @@ Partial Public Class mFrmH7651DKA
                         Exit Function
                     End If
                     'データがデータベースにあるとき
-                Case 1
+                Case eMerge.更新_修正
                     subgdtbSiftTR_To_mudtSift(wrowSIFT)
                     If gobjSIFTTR.FncSiftTR_UpDate_H7651DK Then
                     Else
@@ -528,7 +528,7 @@ Partial Public Class mFrmH7651DKA
                         Exit Function
                     End If
 
-                Case 2
+                Case eMerge.削除_除外
                     subgdtbSiftTR_To_mudtSift(wrowSIFT)
                     If gobjSIFTTR.FncSiftTR_Erase_H7651DK Then
                         If gobjSIFTTR.FncSiftTR_Insert_H7651DK Then

@@ -97,7 +97,7 @@ Partial Public Class mFrmH7651DKA
         lngCD = Val(txt担当者.Text)
 
         CntFP.mcntFPstrMsg = ""               'ガイダンス表示
-        CntFP.cntsubFP_Disp(5)
+        CntFP.cntsubFP_Disp(EM_cntFUNC_DISP_MSG)
 
         ' The cancel flag skips the lookup once and is then reset. It is also reset at the end, so
         ' it never lasts beyond one LostFocus.
