@@ -4,7 +4,6 @@ Option Explicit On
 Imports GrapeCity.Win.MultiRow
 Imports System.ComponentModel
 Imports Oracle.DataAccess.Client
-Imports Oracle.DataAccess.Types
 
 Partial Public Class mFrmH7651DKA
     Inherits Form

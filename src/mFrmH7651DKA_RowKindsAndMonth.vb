@@ -9,7 +9,6 @@ Imports System.Math
 Imports Microsoft.VisualBasic
 Imports System.Collections.Generic
 Imports System.Windows.Forms
-Imports GrapeCity.Win.MultiRow.MultiRowColumnFilterHelper
 
 Partial Public Class mFrmH7651DKA
     Inherits System.Windows.Forms.Form

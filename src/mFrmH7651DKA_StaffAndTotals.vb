@@ -1,6 +1,4 @@
 Imports H7651DKA.clsCommDB
-Imports H7651DKA.CntFP
-Imports H7651DKA.CntFP.CntFPProperty
 Imports H7651DKA.modFrmH7651DKA
 Imports H7651DKA.clsTENPO.mclsTENPO
 Imports H7651DKA.clsTANTO.mclsTANTO
