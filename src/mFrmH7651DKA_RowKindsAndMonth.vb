@@ -345,9 +345,11 @@ Partial Public Class mFrmH7651DKA
         With gobjTanto
             .mintKAISYA = gintIni会社
             ' The staff list is rebuilt only when the month changes. The month is remembered only
-            ' once a non-empty list is built, so an empty month is queried again each time.
+            ' once a non-empty list is built, so an empty month is queried again each time, and
+            ' the month whose list is cleared here is forgotten.
             If Not (gintYYYYMM_Back = intYYYYMM) Then
                 gdtbTanto.Clear()
+                gintYYYYMM_Back = 0
                 If .FncTANTO_DataTable_Get_3(gdtbTanto, 0, 999999999999) Then
                     '存在しない月度の月度のチェック
                     txt担当者.Text = ""
@@ -391,6 +393,7 @@ Partial Public Class mFrmH7651DKA
                         CntFP.cntsubFP_Disp(EM_cntFUNC_DISP_MSG)
                         RowTNT = gdtbTanto.Rows(0)
                         txt担当者.Text = Format(CLng(RowTNT("CD")), "0")
+                        subTantoUpDown(CLng(RowTNT("CD")))
                         gintYYYYMM_Back = intYYYYMM
                     End If
                 End If

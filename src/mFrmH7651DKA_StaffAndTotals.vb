@@ -30,9 +30,9 @@ Partial Public Class mFrmH7651DKA
             End If
         Next
 
-        ' With a single row both F9 and F10 are off. At the first row F9 is off, and at the last
-        ' row F10 is off.
-        If lngTop = lngEnd Then
+        ' With a single row or none both F9 and F10 are off. At the first row F9 is off, and at
+        ' the last row F10 is off.
+        If lngTop >= lngEnd Then
             CntFP.mcntFPintF_FUNC(9) = False
             CntFP.mcntFPintF_FUNC(10) = False
 
